@@ -10,8 +10,8 @@ Public Class ScreenTests
         If Not control.Visible Then Return found
         found.Add(control.Name)
         found.Add(control.Text)
-        If TypeOf control Is ComboBox Then found.AddRange(DirectCast(control, ComboBox).Items.Cast(Of Object)().Select(Function(item) item.ToString()))
-        If TypeOf control Is ToolStrip Then found.AddRange(DirectCast(control, ToolStrip).Items.Cast(Of ToolStripItem)().Select(Function(item) item.Text))
+        If TypeOf control Is ComboBox Then found.AddRange(Texts(DirectCast(control, ComboBox).Items))
+        If TypeOf control Is ToolStrip Then found.AddRange(Texts(DirectCast(control, ToolStrip).Items))
         If TypeOf control Is DataGridView Then found.AddRange(DirectCast(control, DataGridView).Columns.Cast(Of DataGridViewColumn)().Select(Function(column) column.HeaderText))
         For Each child As Control In control.Controls
             found.AddRange(Shown(child))

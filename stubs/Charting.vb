@@ -1,6 +1,7 @@
 ' Stand-in for System.Windows.Forms.DataVisualization.Charting, whose Mono build throws on
 ' Chart.BeginInit: only the types and members that MainForm calls. The chart draws each
-' series' points as columns, scaled to the largest value, and a legend of the series' names.
+' series' points as columns, scaled to the largest value, and a legend of the series' names,
+' all drawn again whenever the chart is resized.
 Imports System.Collections.ObjectModel
 Imports System.Drawing
 Imports System.Linq
@@ -14,6 +15,10 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Public ReadOnly Property Legends As New Collection(Of Legend)
         Public ReadOnly Property Series As New Collection(Of Series)
         Public Property SuppressExceptions As Boolean
+
+        Public Sub New()
+            ResizeRedraw = True
+        End Sub
 
         Public Sub BeginInit() Implements Global.System.ComponentModel.ISupportInitialize.BeginInit
         End Sub

@@ -1,5 +1,4 @@
 Partial Public Class MainForm
-	Inherits System.Windows.Forms.Form
     Private Sub InitializeComponentPart2()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainForm))
         Me.btnejectcd = New System.Windows.Forms.ToolStripButton

@@ -2,8 +2,6 @@ Option Strict Off
 Option Explicit On
 Imports VB = Microsoft.VisualBasic
 Partial Public Class MainForm
-    Inherits System.Windows.Forms.Form
-	Implements WMPLib.IWMPCdrom
 
 	Private Sub InitializeComponentPart9()
 		Me.ch4m.Size = New System.Drawing.Size(48, 26)

@@ -1,6 +1,4 @@
 Partial Class MainForm
-    Inherits System.Windows.Forms.Form
-    Implements WMPLib.IWMPCdrom
 
     Private Sub InitializeComponentPart5()
         '

@@ -5,7 +5,6 @@ Imports System.Threading
 Imports System.Media
 Imports System.Drawing.Printing
 
-Imports System.Runtime.InteropServices.MarshalAs
 Imports System.Runtime.InteropServices
 
 Imports System.Management
@@ -13,8 +12,6 @@ Imports System.Windows.Forms.DataVisualization.Charting
 Imports System.Security
 
 Partial Public Class MainForm
-    Inherits System.Windows.Forms.Form
-    Implements WMPLib.IWMPCdrom
 
     Private Sub InitializeComponentPart14()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainForm))

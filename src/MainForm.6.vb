@@ -23,8 +23,6 @@ Imports AxWMPLib
 
 Partial Public Class MainForm
 
-    Inherits System.Windows.Forms.Form
-
     Private Sub InitializeComponentPart15()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainForm))
         Me.Label5.Name = "Label5"

@@ -11,8 +11,6 @@ Imports System.Security.AccessControl
 Imports System.Net.Sockets
 Imports System.Management
 Partial Public Class MainForm
-    Inherits System.Windows.Forms.Form
-    Implements WMPLib.IWMPCdrom
 
     Private Sub InitializeComponentPart3()
         '
